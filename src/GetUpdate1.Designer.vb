@@ -23,6 +23,7 @@ Partial Class GetUpdate1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.Button1 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'CheckBox1
@@ -30,15 +31,25 @@ Partial Class GetUpdate1
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Location = New System.Drawing.Point(3, 3)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(179, 17)
+        Me.CheckBox1.Size = New System.Drawing.Size(152, 17)
         Me.CheckBox1.TabIndex = 0
-        Me.CheckBox1.Text = "Check for updates automatically"
+        Me.CheckBox1.Text = "Check for updates at start"
         Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(3, 40)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(150, 23)
+        Me.Button1.TabIndex = 1
+        Me.Button1.Text = "Check for updates now"
+        Me.Button1.UseVisualStyleBackColor = True
         '
         'GetUpdate1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.CheckBox1)
         Me.Name = "GetUpdate1"
         Me.Size = New System.Drawing.Size(188, 74)
@@ -47,4 +58,5 @@ Partial Class GetUpdate1
 
     End Sub
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

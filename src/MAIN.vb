@@ -2,6 +2,10 @@ Public Class MAIN
 
     Private Note As String = ""
 
+    Private Sub MAIN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Settings.auto_update Then GetUpdate1.CheckForUpdates(True)
+    End Sub
+
     Public Sub SetNoteInReminder(ByVal text As String)
         Note = text
     End Sub

@@ -2,13 +2,14 @@
 
 Public Class JobTests
 
-    ' The program's default instances, made anew for each test.
+    ' The program's default instances, made anew for each test, with no update check at start.
     Private Shared Function Fresh() As Quick_Remind_Me_.My.MyProject.MyForms
         Dim F = Quick_Remind_Me_.My.MyProject.Forms
         F.MAIN = Nothing
         F.REMINDER = Nothing
         F.NoteEdit = Nothing
         F.SETTINGS = Nothing
+        Quick_Remind_Me_.My.MySettings.Default.auto_update = False
         Return F
     End Function
 

@@ -50,6 +50,15 @@ Namespace My
                 Me("auto_update") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8085/version.txt")>  _
+        Public ReadOnly Property update_url() As String
+            Get
+                Return CType(Me("update_url"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
